@@ -3,9 +3,8 @@ Public Class Form2
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the caption set in the designer, so change the title here rather than there.
         Me.Text = "PELDERIO EM Aware TNG Calculator, Version 3.0.3"
-        ' Appends to the empty text the designer sets; Load runs once per form instance, so the
-        ' help is never duplicated.
-        rbxHelp.Text &= "This is utility application for calculating estimated ESD Event strength data from EM Aware TNG ® ESD monitors (U.S. Patent 6.563.319" & vbCrLf
+        ' Sets the text anew, since Load runs again on each ShowDialog of the same instance.
+        rbxHelp.Text = "This is utility application for calculating estimated ESD Event strength data from EM Aware TNG ® ESD monitors (U.S. Patent 6.563.319" & vbCrLf
         rbxHelp.Text &= vbCrLf
         rbxHelp.Text &= "To use this program, follow the instructions below:" & vbCrLf
         rbxHelp.Text &= vbCrLf
